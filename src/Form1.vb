@@ -1047,7 +1047,7 @@ am:
         TextBox6.Visible = False
         Button21.Visible = False
         If TextBox6.Text = "YOUR_ADMIN_PASSWORD" Then
-            kontrol1.Show()
+            derssirala.Show()
         End If
         TextBox6.Text = ""
 

@@ -624,6 +624,6 @@ L0:
     End Sub
 
     Private Sub Button1_Click_1(sender As System.Object, e As System.EventArgs) Handles Button1.Click
-        guncelle.Show()
+        derssirala.Show()
     End Sub
 End Class
