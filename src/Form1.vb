@@ -265,11 +265,12 @@ l1:
         komut.Parameters.AddWithValue("@ADINIZ", TextBox5.Text)
         komut.Parameters.AddWithValue("@DERS", TextBox3.Text)
         komut.Parameters.AddWithValue("@TP", TextBox4.Text)
-        ' The WHERE clause matches the current TextBox7 value, so a row is updated only if that
-        ' e-mail already exists in the table.
-        komut.Parameters.AddWithValue("@ESKIEMAIL", TextBox7.Text)
+        ' The WHERE clause matches the e-mail the row was loaded with, so a changed e-mail is
+        ' saved too; the program then goes on with the new one.
+        komut.Parameters.AddWithValue("@ESKIEMAIL", mail)
         komut.ExecuteNonQuery()
         bag.Close()
+        mail = TextBox7.Text
         kulbul()
     End Function
     ''' <summary>
@@ -748,8 +749,8 @@ l1:
     Function kontrol()
 
         If Len(TextBox1.Text) = Len(TextBox2.Text) And TextBox1.Text = TextBox2.Text Then      ' textbox'ların uzunlukları eşit ise  ve içerikleri tamamen ise
-            ' b passes skn before it is wrapped back to 1.
-            If b <= skn Then      ' yazı bittimi kontrolu
+            ' After the last line, skn, the lesson goes back to line 1.
+            If b < skn Then      ' yazı bittimi kontrolu
                 b = b + 1
             Else
                 b = 1

@@ -66,8 +66,8 @@ Public Module Yardim
     End Sub
 
     ''' <summary>
-    ''' Runs the action; the next modal dialog it opens gets the answer typed and OK pressed.
-    ''' Returns the text that the dialog showed.
+    ''' Runs the action; each modal dialog it opens gets the answer typed and OK pressed.
+    ''' Returns the text that the last dialog showed.
     ''' </summary>
     Public Function Cevapla(ByVal cevap As String, ByVal islem As Action) As String
         Dim acik As New List(Of Form)(Application.OpenForms.Cast(Of Form)())
@@ -77,7 +77,7 @@ Public Module Yardim
             Sub()
                 Dim pencere As Form = Application.OpenForms.Cast(Of Form)().LastOrDefault(Function(f) Not acik.Contains(f) AndAlso f.Modal)
                 If pencere Is Nothing Then Return
-                zaman.Stop()
+                acik.Add(pencere)
                 Dim yazi As FieldInfo = pencere.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
                 gosterilen = If(yazi IsNot Nothing, CStr(yazi.GetValue(pencere)), String.Join(" ", pencere.Controls.OfType(Of Label)().Select(Function(l) l.Text)))
                 For Each kutu As TextBox In pencere.Controls.OfType(Of TextBox)()
@@ -86,14 +86,23 @@ Public Module Yardim
                 pencere.DialogResult = DialogResult.OK
             End Sub
         zaman.Start()
-        islem()
-        zaman.Dispose()
+        Try
+            islem()
+        Finally
+            zaman.Dispose()
+        End Try
         Return gosterilen
     End Function
 
+    Public Sub FormlariKapat()
+        For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
+            f.Dispose()
+        Next
+    End Sub
+
     ''' <summary>Starts Form1 as the program does, answering its e-mail prompt.</summary>
     Public Function Form1Ac(ByVal mail As String) As Form1
-        Dim f As New Form1
+        Dim f As Form1 = Global.belroro.My.MyProject.Forms.Form1
         Cevapla(mail, AddressOf f.Show)
         Return f
     End Function
