@@ -17,7 +17,7 @@ Public Class derssirala
     Dim cmd As OleDbCommand
 
     Private Sub derssirala_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-
+        verioku()
     End Sub
 
     Private Sub DataGridView1_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView1.CellContentClick
@@ -27,9 +27,8 @@ Public Class derssirala
     End Sub
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
-        ' For example, satirno 5 gives ysatir 4. For rows 0 to 2, ysatir keeps whatever value it
-        ' last had.
-        If satirno > 2 Then ysatir = satirno - 1
+        ' For example, satirno 5 gives ysatir 4. The first row, 0, stays where it is.
+        If satirno > 0 Then ysatir = satirno - 1 Else ysatir = satirno
         tut = DataGridView1.Rows(satirno).Cells(1).Value
         tut1 = DataGridView1.Rows(ysatir).Cells(1).Value
         ' Only the METIN texts swap. The NUM cells stay in place, so each text is saved under its
@@ -58,7 +57,7 @@ Public Class derssirala
         bag.Close()
         DataGridView1.Rows(satirno).Cells(1).Selected = False
         DataGridView1.Rows(ysatir).Cells(1).Selected = True
-        If satirno > 2 Then satirno = satirno - 1
+        If satirno > 0 Then satirno = satirno - 1
         ' This keeps the moved row five rows below the top. For example, satirno 20 scrolls to row
         ' 15.
         If satirno < skn - 5 And satirno > 5 Then DataGridView1.FirstDisplayedScrollingRowIndex = satirno - 5
@@ -67,7 +66,8 @@ Public Class derssirala
     End Sub
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
-        If satirno < skn Then ysatir = satirno + 1
+        ' The last row, skn - 1, stays where it is.
+        If satirno < skn - 1 Then ysatir = satirno + 1 Else ysatir = satirno
         tut = DataGridView1.Rows(satirno).Cells(1).Value
         tut1 = DataGridView1.Rows(ysatir).Cells(1).Value
         DataGridView1.Rows(ysatir).Cells(1).Value = tut
@@ -92,7 +92,7 @@ Public Class derssirala
         bag.Close()
         DataGridView1.Rows(satirno).Cells(1).Selected = False
         DataGridView1.Rows(ysatir).Cells(1).Selected = True
-        If satirno < skn Then satirno = satirno + 1
+        If satirno < skn - 1 Then satirno = satirno + 1
         If satirno < skn - 5 And satirno > 5 Then DataGridView1.FirstDisplayedScrollingRowIndex = satirno - 5
     End Sub
 
@@ -126,23 +126,23 @@ Public Class derssirala
         verioku()
     End Sub
     Function verioku()
+        ' CheckedChanged fires inside InitializeComponent, before the grid has its columns; the
+        ' Load event loads the grid then.
+        If DataGridView1.ColumnCount = 0 Then Exit Function
         If RadioButton1.Checked = True Then sorgu = "SELECT * FROM QKLV"
         If RadioButton2.Checked = True Then sorgu = "SELECT * FROM FKLV"
         satirno = 10
         bag.Open()
         komut = New OleDbCommand(sorgu, bag)
-        ' ExecuteScalar returns the first column of the first row, so skn takes that record's NUM.
-        skn = komut.ExecuteScalar
-        komut = New OleDbCommand(sorgu, bag)
         Dim cvp As Integer = 1
         Dim okuma As OleDbDataReader = komut.ExecuteReader
-        ' Grid rows 1 to 2000 are filled, and row 0 is not written here.
-        For cvp = 1 To 2000
-            okuma.Read()
-            DataGridView1.Rows(cvp).Cells(0).Value = okuma(0)
-            DataGridView1.Rows(cvp).Cells(1).Value = okuma(1)
-
-        Next
+        ' Grid rows 0 to skn - 1 hold the table's lines, and skn is the number of lines loaded.
+        DataGridView1.Rows.Clear()
+        skn = 0
+        Do While okuma.Read()
+            DataGridView1.Rows.Add(okuma(0), okuma(1))
+            skn = skn + 1
+        Loop
         bag.Close()
 
     End Function
