@@ -73,7 +73,7 @@ Public Class Form3
         ListBox1.SelectedIndex = 0
         ' Index 2 is the item "3". Its SelectedIndexChanged reloads the text with r = 180 seconds.
         ListBox2.SelectedIndex = 2
-
+        bul1()
     End Sub
 
 
@@ -156,8 +156,8 @@ Public Class Form3
 
         RichTextBox2.Select()
      
-        ' Items are added without clearing the list first.
-        For t1 = 1 To skn
+        ' Only the numbers the list does not hold yet are added, so it holds 1 to skn once.
+        For t1 = ListBox1.Items.Count + 1 To skn
             ListBox1.Items.Add(t1.ToString)
         Next
         Dim DR As OleDbDataReader
@@ -281,7 +281,7 @@ L0:
         komut.ExecuteNonQuery()
 
         bag.Close()
-
+        bul1()
     End Sub
 
     Private Sub RichTextBox2_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles RichTextBox2.KeyPress
@@ -369,6 +369,9 @@ L0:
                 kk = w + 1
             End If
             Label10.Text = pu
+            ' Clearing the box raises TextChanged again; without the space it only selects the
+            ' next word.
+            sontus = ""
             RichTextBox2.Text = ""
         End If
         ' kl is never set to anything but 0 in this class, so the next word is always re-selected
@@ -462,7 +465,7 @@ L0:
         End If
     End Sub
 
-    Private Sub RichTextBox1_KeyPress(sender As Object, e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub RichTextBox1_KeyPress(sender As Object, e As System.Windows.Forms.KeyPressEventArgs) Handles RichTextBox1.KeyPress
         If Asc(e.KeyChar) = 23 Or Asc(e.KeyChar) = 24 Or Asc(e.KeyChar) = 3 Then
             Clipboard.Clear()
             Clipboard.SetText("Telravia Eğitim Kurumları (000) 000 0 000 - http://www.telravia.example")
@@ -472,13 +475,14 @@ L0:
     Private Sub Button2_Click(sender As System.Object, e As System.EventArgs) Handles Button2.Click
         Button2.Visible = False
         Me.Refresh()
-        ' Moves to the next text number while the current one is within skn. Otherwise it goes
-        ' back to the first text.
-        If Val(ListBox1.SelectedItem) <= skn Then
+        ' Moves to the next text number before the last one, skn. After the last it goes back to
+        ' the first text. bul then loads it.
+        If Val(ListBox1.SelectedItem) < skn Then
             ListBox1.SelectedIndex = Val(ListBox1.SelectedIndex) + 1
         Else
             ListBox1.SelectedIndex = 0
         End If
+        bul()
 
         RichTextBox2.Enabled = True
         RichTextBox1.DeselectAll()
@@ -597,14 +601,10 @@ L0:
         komut = New OleDbCommand(sorgu, bag)
         Dim DR As OleDbDataReader = komut.ExecuteReader()
 
-        I = 1
+        ' One grid row per result: METINNO, MSURE, DOGRU, YANLIS and TARIH.
+        DataGridView1.Rows.Clear()
         Do While DR.Read
-            DataGridView1.Rows(I).Cells(1).Value = "1"
-            DataGridView1.Rows(I).Cells(2).Value = "2"
-            DataGridView1.Rows(I).Cells(3).Value = DR(5)
-            DataGridView1.Rows(I).Cells(4).Value = DR(6)
-            DataGridView1.Rows(I).Cells(5).Value = DR(7)
-            I = I + 1
+            DataGridView1.Rows.Add(DR(2), DR(3), DR(4), DR(5), DR(6))
         Loop
 
 
