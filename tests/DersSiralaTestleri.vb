@@ -1,22 +1,10 @@
 Public Class DersSiralaTestleri
-    Implements IDisposable
-
-    Public Sub New()
-        YeniVeritabani()
-    End Sub
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        FormlariKapat()
-    End Sub
+    Inherits TemizBaslangic
 
     Private Shared Function Ac() As derssirala
         Dim f As derssirala = Global.belroro.My.MyProject.Forms.derssirala
         f.Show()
         Return f
-    End Function
-
-    Private Shared Function Satir(ByVal tablo As String, ByVal num As Integer) As String
-        Return CStr(Sorgu("SELECT METIN FROM " & tablo & " WHERE NUM=?", num))
     End Function
 
     ''' <summary>Clicks the text of a grid row, as the user picks the line to move.</summary>

@@ -1,17 +1,5 @@
 Public Class Form1Testleri
-    Implements IDisposable
-
-    Public Sub New()
-        YeniVeritabani()
-    End Sub
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        FormlariKapat()
-    End Sub
-
-    Private Shared Function Satir(ByVal tablo As String, ByVal num As Integer) As String
-        Return CStr(Sorgu("SELECT METIN FROM " & tablo & " WHERE NUM=?", num))
-    End Function
+    Inherits TemizBaslangic
 
     <Fact>
     Public Sub YeniKullaniciSatirAlirVeDersBirGosterilir()

@@ -1,13 +1,5 @@
 Public Class Form3Testleri
-    Implements IDisposable
-
-    Public Sub New()
-        YeniVeritabani()
-    End Sub
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        FormlariKapat()
-    End Sub
+    Inherits TemizBaslangic
 
     ''' <summary>Opens Form3 the way the user does: Form1's "Metin Çalışması" button.</summary>
     Private Shared Function Form3Ac() As Form3
@@ -15,10 +7,6 @@ Public Class Form3Testleri
         f1.TextBox5.Text = "Ali"
         Tikla(f1.Button19)
         Return Global.belroro.My.MyProject.Forms.Form3
-    End Function
-
-    Private Shared Function Metin(ByVal tablo As String, ByVal num As Integer) As String
-        Return RTrim(CStr(Sorgu("SELECT METIN FROM " & tablo & " WHERE NUM=?", num)))
     End Function
 
     Private Shared Function Renk(ByVal f As Form3, ByVal bas As Integer, ByVal uz As Integer) As Drawing.Color
@@ -34,7 +22,7 @@ Public Class Form3Testleri
         Assert.True(f.Visible)
         Assert.Equal("Ali", f.Label22.Text)
         Assert.Equal({"1", "2", "3"}, f.ListBox1.Items.Cast(Of String)().ToArray())
-        Assert.Equal(Metin("SERMETIN", 1), f.RichTextBox1.Text)
+        Assert.Equal(Satir("SERMETIN", 1), f.RichTextBox1.Text)
         Assert.Equal("180", f.Label2.Text)
         Assert.Equal("Sabah ", f.Label6.Text)
     End Sub
@@ -59,12 +47,12 @@ Public Class Form3Testleri
         Assert.Equal("180 Saniyede,   Doğru: 1,   Yanlış : 1 Kelime Yazdınız", f.Label19.Text)
         Assert.False(f.RichTextBox2.Enabled)
         Assert.True(f.Button2.Visible)
-        Dim satir As DataGridViewRow = f.DataGridView1.Rows(0)
-        Assert.Equal({"1", "3", "1", "1", CStr(Date.Today)}, satir.Cells.Cast(Of DataGridViewCell)().Select(Function(c) CStr(c.Value)).ToArray())
+        Dim sonuc As DataGridViewRow = f.DataGridView1.Rows(0)
+        Assert.Equal({"1", "3", "1", "1", CStr(Date.Today)}, sonuc.Cells.Cast(Of DataGridViewCell)().Select(Function(c) CStr(c.Value)).ToArray())
         Assert.Equal(1L, Sorgu("SELECT COUNT(*) FROM KULMETIN WHERE EMAIL=? AND METINNO=1 AND MSURE=3 AND DOGRU=1 AND YANLIS=1", "Ali"))
         Tikla(f.Button2)
         Assert.Equal(1, f.ListBox1.SelectedIndex)
-        Assert.Equal(Metin("SERMETIN", 2), f.RichTextBox1.Text)
+        Assert.Equal(Satir("SERMETIN", 2), f.RichTextBox1.Text)
         Assert.True(f.RichTextBox2.Enabled)
         Assert.Equal("180", f.Label2.Text)
     End Sub
@@ -75,7 +63,7 @@ Public Class Form3Testleri
         f.ListBox1.SelectedIndex = 2
         Tikla(f.Button2)
         Assert.Equal(0, f.ListBox1.SelectedIndex)
-        Assert.Equal(Metin("SERMETIN", 1), f.RichTextBox1.Text)
+        Assert.Equal(Satir("SERMETIN", 1), f.RichTextBox1.Text)
     End Sub
 
     <Fact>
@@ -83,11 +71,11 @@ Public Class Form3Testleri
         Dim f As Form3 = Form3Ac()
         f.ListBox1.SelectedIndex = 1
         Tetikle(f.ListBox1, "MouseClick", New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0))
-        Assert.Equal(Metin("SERMETIN", 2), f.RichTextBox1.Text)
+        Assert.Equal(Satir("SERMETIN", 2), f.RichTextBox1.Text)
         f.ListBox2.SelectedIndex = 4
         Assert.Equal("300", f.Label2.Text)
         f.RadioButton2.Checked = True
-        Assert.Equal(Metin("MULAKAT", 2), f.RichTextBox1.Text)
+        Assert.Equal(Satir("MULAKAT", 2), f.RichTextBox1.Text)
         Assert.Equal(3, f.ListBox1.Items.Count)
     End Sub
 

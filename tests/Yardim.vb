@@ -30,6 +30,10 @@ Public Module Yardim
         End Try
     End Function
 
+    Public Function Satir(ByVal tablo As String, ByVal num As Integer) As String
+        Return CStr(Sorgu("SELECT METIN FROM " & tablo & " WHERE NUM=?", num))
+    End Function
+
     Public Function Alan(ByVal nesne As Object, ByVal ad As String) As Object
         Return nesne.GetType().GetField(ad, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(nesne)
     End Function
@@ -107,3 +111,16 @@ Public Module Yardim
         Return f
     End Function
 End Module
+
+''' <summary>Each test starts from the shipped database and closes the forms it opened.</summary>
+Public MustInherit Class TemizBaslangic
+    Implements IDisposable
+
+    Protected Sub New()
+        YeniVeritabani()
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        FormlariKapat()
+    End Sub
+End Class
