@@ -134,7 +134,7 @@ Public Class Form1Testleri
         Tetikle(f.TextBox2, "GotFocus")
         Assert.True(f.Button1.Visible And Not f.Button17.Visible, "F klavyede u: sol serçe")
         f.CheckBox1.Checked = False
-        f.panelkontrol()
+        Tikla(f.Button13)
         Assert.False(f.Panel1.Visible)
     End Sub
 
