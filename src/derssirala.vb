@@ -134,7 +134,6 @@ Public Class derssirala
         satirno = 10
         bag.Open()
         komut = New OleDbCommand(sorgu, bag)
-        Dim cvp As Integer = 1
         Dim okuma As OleDbDataReader = komut.ExecuteReader
         ' Grid rows 0 to skn - 1 hold the table's lines, and skn is the number of lines loaded.
         DataGridView1.Rows.Clear()
