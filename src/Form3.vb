@@ -269,7 +269,7 @@ L0:
         bag.Open()
         ' OLE DB binds ? markers by position, not by name. The AddWithValue calls must stay in the
         ' column order.
-        sorgu = "INSERT INTO KULMETIN (EMAIL,METINNO,MSURE,DOGRU,YANLIS,TARIH) VALUES (?,?,?,?,?,?)"
+        Dim sorgu As String = "INSERT INTO KULMETIN (EMAIL,METINNO,MSURE,DOGRU,YANLIS,TARIH) VALUES (?,?,?,?,?,?)"
 
         komut = New OleDbCommand(sorgu, bag)
         komut.Parameters.AddWithValue("@EMAIL", Form1.TextBox5.Text)
@@ -344,12 +344,13 @@ L0:
 
         Label1.Visible = False
         If sontus = " " Or sontus = vbCr Then
-            ' The typed text includes the space just entered, which matches the trailing space in
-            ' Label6. The colour is applied to the still-selected word before the selection moves.
+            ' The typed text ends with the space or Enter just entered. Trailing white space is left
+            ' out on both sides, since the last word in Label6 has no trailing space. The colour is
+            ' applied to the still-selected word before the selection moves.
             k1 = Label6.Text
             k2 = RichTextBox2.Text
             kn = 0
-            If k1 = k2 Then
+            If k1.TrimEnd() = k2.TrimEnd() Then
                 RichTextBox1.SelectionColor = Color.Green
                 pu = pu + 1
             Else
@@ -595,7 +596,7 @@ L0:
     End Sub
 
     Function bul1()
-        sorgu = "SELECT * FROM KULMETIN"
+        Dim sorgu As String = "SELECT * FROM KULMETIN"
 
         bag.Open()
         komut = New OleDbCommand(sorgu, bag)

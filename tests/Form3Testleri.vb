@@ -80,6 +80,26 @@ Public Class Form3Testleri
     End Sub
 
     <Fact>
+    Public Sub DakikaVeKucukHarfSecilinceMetinBirKalir()
+        Sorgu("INSERT INTO KULMETIN (EMAIL,METINNO,MSURE,DOGRU,YANLIS,TARIH) VALUES (?,1,3,5,0,?)", "veli@ornek.com", CStr(Date.Today))
+        Dim f As Form3 = Form3Ac()
+        f.ListBox2.SelectedIndex = 0
+        f.CheckBox2.Checked = True
+        Assert.Equal(Satir("SERMETIN", 1).ToLower, f.RichTextBox1.Text)
+    End Sub
+
+    <Fact>
+    Public Sub SonKelimeDahilHerDogruKelimeSayilir()
+        Dim f As Form3 = Form3Ac()
+        Dim metin As String = f.RichTextBox1.Text
+        Yaz(f.RichTextBox2, metin & " ")
+        Assert.Equal(CStr(metin.Split(" "c).Length), f.Label10.Text)
+        Assert.Equal("0", f.Label18.Text)
+        Dim son As Integer = metin.LastIndexOf(" ") + 1
+        Assert.Equal(Drawing.Color.Green, Renk(f, son, metin.Length - son))
+    End Sub
+
+    <Fact>
     Public Sub NoktalamasizKucukHarfVePaneliGizle()
         Dim f As Form3 = Form3Ac()
         f.CheckBox1.Checked = True
