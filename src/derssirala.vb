@@ -20,14 +20,16 @@ Public Class derssirala
         verioku()
     End Sub
 
-    Private Sub DataGridView1_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView1.CellContentClick
-        ' Only clicks on cell content update satirno, and satirno is the row that the up and down
-        ' buttons move.
-        satirno = DataGridView1.CurrentCellAddress.Y
+    Private Sub DataGridView1_CellEnter(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView1.CellEnter
+        ' Any click in a row or an arrow key makes it the current row, and satirno is the row that
+        ' the up and down buttons move.
+        satirno = e.RowIndex
     End Sub
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
-        ' For example, satirno 5 gives ysatir 4. The first row, 0, stays where it is.
+        ' For example, satirno 5 gives ysatir 4. The first row, 0, stays where it is, and the
+        ' empty new row, skn, is no line.
+        If satirno >= skn Then Exit Sub
         If satirno > 0 Then ysatir = satirno - 1 Else ysatir = satirno
         tut = DataGridView1.Rows(satirno).Cells(1).Value
         tut1 = DataGridView1.Rows(ysatir).Cells(1).Value
@@ -67,6 +69,7 @@ Public Class derssirala
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         ' The last row, skn - 1, stays where it is.
+        If satirno >= skn Then Exit Sub
         If satirno < skn - 1 Then ysatir = satirno + 1 Else ysatir = satirno
         tut = DataGridView1.Rows(satirno).Cells(1).Value
         tut1 = DataGridView1.Rows(ysatir).Cells(1).Value

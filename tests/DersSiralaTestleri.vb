@@ -38,6 +38,16 @@ Public Class DersSiralaTestleri
     End Sub
 
     <Fact>
+    Public Sub YukariMetnineTiklanmadanSecilenSatiriTasir()
+        Dim f As derssirala = Ac()
+        Dim dort As String = Satir("QKLV", 4), bes As String = Satir("QKLV", 5)
+        f.DataGridView1.CurrentCell = f.DataGridView1.Rows(4).Cells(1)
+        Tikla(f.Button1)
+        Assert.Equal(bes, Satir("QKLV", 4))
+        Assert.Equal(dort, Satir("QKLV", 5))
+    End Sub
+
+    <Fact>
     Public Sub AsagiSatiriAltindakiyleDegistirir()
         Dim f As derssirala = Ac()
         Dim on1 As String = Satir("QKLV", 10), on2 As String = Satir("QKLV", 11)
@@ -61,6 +71,10 @@ Public Class DersSiralaTestleri
         Tikla(f.Button2)
         Assert.Equal(son, Satir("QKLV", 220))
         Assert.Equal(son, f.DataGridView1.Rows(219).Cells(1).Value)
+        f.DataGridView1.CurrentCell = f.DataGridView1.Rows(220).Cells(1)
+        Tikla(f.Button1)
+        Assert.Equal(son, Satir("QKLV", 220))
+        Assert.Equal(Satir("QKLV", 219), f.DataGridView1.Rows(218).Cells(1).Value)
     End Sub
 
     <Fact>
