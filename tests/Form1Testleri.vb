@@ -16,7 +16,7 @@ Public Class Form1Testleri
         Form1Ac("ali@ornek.com")
         FormlariKapat()
         Sorgu("UPDATE KULLANICI SET ADINIZ=?, DERS=?, TP=?, QKLAVYE=0, FKLAVYE=1, HATAIZNI=1, SURE=? WHERE EMAIL=?", "Ali", 5, 40, 2, "ali@ornek.com")
-        Dim f As Form1 = Form1Ac("ali@ornek.com")
+        Dim f As Form1 = Form1Ac("Ali@Ornek.com")
         Assert.Equal("Merhaba Ali", f.Label16.Text)
         Assert.Equal(Satir("FKLV", 5), f.TextBox1.Text)
         Assert.Equal("40", f.Label12.Text)
