@@ -10,7 +10,7 @@ Public Class DersSiralaTestleri
     ''' <summary>Clicks the text of a grid row, as the user picks the line to move.</summary>
     Private Shared Sub SatiraTikla(ByVal f As derssirala, ByVal satir As Integer)
         f.DataGridView1.CurrentCell = f.DataGridView1.Rows(satir).Cells(1)
-        Tetikle(f.DataGridView1, "CellContentClick", New DataGridViewCellEventArgs(1, satir))
+        Tetikle(f.DataGridView1, "CellClick", New DataGridViewCellEventArgs(1, satir))
     End Sub
 
     <Fact>
@@ -55,8 +55,12 @@ Public Class DersSiralaTestleri
         Tikla(f.Button2)
         Assert.Equal(on2, Satir("QKLV", 10))
         Assert.Equal(on1, Satir("QKLV", 11))
+        SatiraTikla(f, 9)
         Tikla(f.Button2)
-        Assert.Equal(on1, Satir("QKLV", 12))
+        Assert.Equal(on1, Satir("QKLV", 10))
+        Assert.Equal(on2, Satir("QKLV", 11))
+        Tikla(f.Button2)
+        Assert.Equal(on2, Satir("QKLV", 12))
     End Sub
 
     <Fact>
