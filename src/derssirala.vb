@@ -21,8 +21,8 @@ Public Class derssirala
     End Sub
 
     Private Sub DataGridView1_CellEnter(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView1.CellEnter, DataGridView1.CellClick
-        ' A click in a row, also on the current cell, or an arrow key picks the row, and satirno is the row that
-        ' the up and down buttons move.
+        ' A click in a row, also on the current cell, or an arrow key picks the row, and satirno is
+        ' the row that the up and down buttons move.
         satirno = e.RowIndex
     End Sub
 
