@@ -66,7 +66,10 @@ Public Class DersSiralaTestleri
     <Fact>
     Public Sub IlkSatirYukariSonSatirAsagiGitmez()
         Dim f As derssirala = Ac()
-        Dim ilk As String = Satir("QKLV", 1), son As String = Satir("QKLV", 220)
+        Dim ilk As String = Satir("QKLV", 1), uc As String = Satir("QKLV", 3), son As String = Satir("QKLV", 220)
+        SatiraTikla(f, 2)
+        Tikla(f.Button1)
+        Assert.Equal(uc, Satir("QKLV", 2))
         SatiraTikla(f, 0)
         Tikla(f.Button1)
         Assert.Equal(ilk, Satir("QKLV", 1))
