@@ -39,6 +39,8 @@ Public Class derssirala
         DataGridView1.Rows(satirno).Cells(1).Value = tut1
         nm = DataGridView1.Rows(ysatir).Cells(0).Value
         nm1 = DataGridView1.Rows(satirno).Cells(0).Value
+        ' A connection that a failed update left open is closed before it is opened again.
+        bag.Close()
         bag.Open()
         If RadioButton1.Checked = True Then sorgu = "UPDATE qklv SET METIN=? WHERE NUM=?"
         If RadioButton2.Checked = True Then sorgu = "UPDATE fklv SET METIN=? WHERE NUM=?"
@@ -77,6 +79,7 @@ Public Class derssirala
         DataGridView1.Rows(satirno).Cells(1).Value = tut1
         nm = DataGridView1.Rows(ysatir).Cells(0).Value
         nm1 = DataGridView1.Rows(satirno).Cells(0).Value
+        bag.Close()
         bag.Open()
         If RadioButton1.Checked = True Then sorgu = "UPDATE qklv SET METIN=? WHERE NUM=?"
         If RadioButton2.Checked = True Then sorgu = "UPDATE fklv SET METIN=? WHERE NUM=?"
@@ -103,6 +106,7 @@ Public Class derssirala
         Dim i As Integer
         ' Every row from 0 to skn-1 is written back.
         For i = 0 To skn - 1
+            bag.Close()
             bag.Open()
             tut = DataGridView1.Rows(i).Cells(1).Value
             nm = DataGridView1.Rows(i).Cells(0).Value
@@ -135,6 +139,7 @@ Public Class derssirala
         If RadioButton1.Checked = True Then sorgu = "SELECT * FROM QKLV"
         If RadioButton2.Checked = True Then sorgu = "SELECT * FROM FKLV"
         satirno = 10
+        bag.Close()
         bag.Open()
         komut = New OleDbCommand(sorgu, bag)
         Dim okuma As OleDbDataReader = komut.ExecuteReader
