@@ -536,7 +536,7 @@ l1:
                 Button16.Visible = True
                 el = "sol"
             End If
-            If bektus = "A" Or bektus = "$" Or bektus = "I" Or bektus = "C" Or bektus = "5" Or bektus = "O" Or bektus = "Ü" Or bektus = "Ç" Then
+            If bektus = "A" Or bektus = "$" Or bektus = "I" Or bektus = "C" Or bektus = "%" Or bektus = "O" Or bektus = "Ü" Or bektus = "Ç" Then
                 p = 4
                 Button16.Visible = True
                 el = "sol"
@@ -683,7 +683,7 @@ l1:
                 Button16.Visible = True
                 el = "sol"
             End If
-            If bektus = "J" Or bektus = "&" Or bektus = "U" Or bektus = "M" Or bektus = "6" Or bektus = "Y" Or bektus = "H" Or bektus = "N" Then
+            If bektus = "J" Or bektus = "&" Or bektus = "U" Or bektus = "M" Or bektus = "&" Or bektus = "Y" Or bektus = "H" Or bektus = "N" Then
                 p = 7
                 Button17.Visible = True
                 el = "sag"
