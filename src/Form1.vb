@@ -115,10 +115,10 @@ Public Class Form1
         komut.Parameters.AddWithValue("@EMAIL", mail)
         Dim control As Integer = 0
         ' Any error from here on goes to l4, not only a missing row, because reading dr(0) after a
-        ' failed Read throws. The result is a new inserted row.
+        ' failed Read throws. A new row is inserted there only when no row was found.
         On Error GoTo l4
         Dim dr As OleDb.OleDbDataReader = komut.ExecuteReader()
-        dr.Read()
+        If dr.Read() Then control = 1
         YK = 1
         KULLBL.Text = dr(0)
         TextBox7.Text = dr(1)       'kullanıcı email adresi
@@ -178,6 +178,11 @@ Public Class Form1
 
         GoTo l1
 l4:
+        ' A found row that could not be read in full is kept as it is.
+        If control = 1 Then
+            bag.Close()
+            GoTo l1
+        End If
         YK = 0         'yeni bir kulllanıcı olduğımuzu gösterir
         bag.Close()
 
@@ -205,6 +210,9 @@ l4:
         komut.Parameters.AddWithValue("@ADINIZ", mail)
         komut.ExecuteNonQuery()
         bag.Close()
+        ' The new user has a row now, so saving the settings panel updates it and adds no second
+        ' one.
+        YK = 1
 l1:
         TextBox1.Text = yaz(b)
     End Function
