@@ -23,8 +23,10 @@ Namespace System.Data.OleDb
         Public Sub Open()
             If baglanti IsNot Nothing Then Throw New InvalidOperationException("The connection is already open.")
             Dim yeni As Boolean = Not File.Exists(dosya)
-            baglanti = New SqliteConnection("Data Source=" & dosya)
-            baglanti.Open()
+            ' Like OleDb, a connection whose Open fails stays closed.
+            Dim acilan As New SqliteConnection("Data Source=" & dosya)
+            acilan.Open()
+            baglanti = acilan
             If yeni Then
                 Using k As SqliteCommand = baglanti.CreateCommand()
                     k.CommandText = File.ReadAllText(Path.ChangeExtension(dosya, ".sql"))
