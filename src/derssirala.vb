@@ -105,8 +105,8 @@ Public Class derssirala
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
         Dim i As Integer
         ' Every row from 0 to skn-1 is written back.
+        bag.Close()
         For i = 0 To skn - 1
-            bag.Close()
             bag.Open()
             tut = DataGridView1.Rows(i).Cells(1).Value
             nm = DataGridView1.Rows(i).Cells(0).Value
