@@ -428,7 +428,7 @@ L0:
 
     End Sub
 
-    Private Sub Button1_Click(sender As System.Object, e As System.EventArgs) Handles Button20.Click
+    Private Sub Button20_Click(sender As System.Object, e As System.EventArgs) Handles Button20.Click
         ETK2.Text = ""
         ETK3.Text = ""
 
@@ -525,7 +525,7 @@ L0:
         bul()
     End Sub
 
-    Private Sub Button19_Click_1(sender As System.Object, e As System.EventArgs) Handles Button19.Click
+    Private Sub Button19_Click(sender As System.Object, e As System.EventArgs) Handles Button19.Click
 
         Form1.Show()
 
@@ -624,7 +624,7 @@ L0:
         bul()
     End Sub
 
-    Private Sub Button1_Click_1(sender As System.Object, e As System.EventArgs) Handles Button1.Click
+    Private Sub Button1_Click(sender As System.Object, e As System.EventArgs) Handles Button1.Click
         derssirala.Show()
     End Sub
 End Class
