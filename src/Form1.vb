@@ -186,7 +186,6 @@ l4:
         YK = 0         'yeni bir kulllanıcı olduğımuzu gösterir
         bag.Close()
 
-        Dim sure As Integer = ListBox1.SelectedIndex
         bag.Open()
         ' New user defaults: lesson 1, score 0, Q keyboard, visual keyboard on, other options off.
         ' SURE is index 13, which is "30" seconds in ListBox1.
@@ -375,7 +374,6 @@ l1:
 
     End Sub
     Private Sub TextBox2_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles TextBox2.KeyDown
-        Dim ua As Integer
         If Asc(e.KeyCode) = 23 Or Asc(e.KeyCode) = 24 Or Asc(e.KeyCode) = 3 Then
             Clipboard.Clear()
             Clipboard.SetText("Öz-Bim Eğitim Kurumları (555) 555 5 555 - http://www.telravia.example")
@@ -473,8 +471,6 @@ l1:
     ''' are right-hand fingers, and 5 and 6 are the thumbs.
     ''' </summary>
     Function tusgosterf(ByVal p As Integer)
-
-        Dim ua As Integer
 
         'parmak kullanarak yazarken bütün tuşları gizler
         If sontus = " " And bektus = " " Then
@@ -616,7 +612,6 @@ l1:
     ''' spaces, the current highlight is left unchanged.
     ''' </summary>
     Function tusgosterq(ByVal p As Integer)
-        Dim ua As Integer
         'parmak kullanarak yazarken bütün tuşları gizler
         If sontus = " " And bektus = " " Then
 
