@@ -479,7 +479,7 @@ L0:
         ' Moves to the next text number before the last one, skn. After the last it goes back to
         ' the first text. bul then loads it.
         If Val(ListBox1.SelectedItem) < skn Then
-            ListBox1.SelectedIndex = Val(ListBox1.SelectedIndex) + 1
+            ListBox1.SelectedIndex = ListBox1.SelectedIndex + 1
         Else
             ListBox1.SelectedIndex = 0
         End If
