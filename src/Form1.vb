@@ -686,7 +686,7 @@ l1:
                 Button16.Visible = True
                 el = "sol"
             End If
-            If bektus = "J" Or bektus = "&" Or bektus = "U" Or bektus = "M" Or bektus = "&" Or bektus = "Y" Or bektus = "H" Or bektus = "N" Then
+            If bektus = "J" Or bektus = "&" Or bektus = "U" Or bektus = "M" Or bektus = "Y" Or bektus = "H" Or bektus = "N" Then
                 p = 7
                 Button17.Visible = True
                 el = "sag"
